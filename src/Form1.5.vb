@@ -1283,13 +1283,13 @@ Partial Public Class Form1
             ' Only the combo texts, the spinner counts and the target date d2 go into the slot. d1
             ' and the computed results are not stored. CInt rounds each Decimal spinner value to a
             ' whole number.
-            synaiyou1 = c1.Text
-            n1hensuu1 = CInt(n1.Value)
-            synaiyou2 = c2.Text
-            n2hensuu1 = CInt(n2.Value)
-            synaiyou3 = c3.Text
-            n3hensuu1 = CInt(n3.Value)
-            d2hensuu1 = d2.Value
+            l11 = c1.Text
+            l12 = CInt(n1.Value)
+            l13 = c2.Text
+            l14 = CInt(n2.Value)
+            l15 = c3.Text
+            l16 = CInt(n3.Value)
+            l17 = d2.Value
 
         ElseIf lode = 2 Then
             ' Cleared first for the same reason as slot 1.
@@ -1562,19 +1562,19 @@ Partial Public Class Form1
             End If
 
             ' Same fields as slot 1, held in this slot's own variables.
-            synaiyou21 = c1.Text
+            l21 = c1.Text
 
-            n1hensuu2 = CInt(n1.Value)
+            l22 = CInt(n1.Value)
 
-            synaiyou22 = c2.Text
+            l23 = c2.Text
 
-            n2hensuu2 = CInt(n2.Value)
+            l24 = CInt(n2.Value)
 
-            synaiyou23 = c3.Text
+            l25 = c3.Text
 
-            n3hensuu2 = CInt(n3.Value)
+            l26 = CInt(n3.Value)
 
-            d2hensuu2 = d2.Value
+            l27 = d2.Value
 
         ElseIf lode = 3 Then
 
@@ -1847,19 +1847,19 @@ Partial Public Class Form1
             End If
 
             ' Same fields as slot 1, held in this slot's own variables.
-            synaiyou31 = c1.Text
+            l31 = c1.Text
 
-            n1hensuu3 = CInt(n1.Value)
+            l32 = CInt(n1.Value)
 
-            synaiyou32 = c2.Text
+            l33 = c2.Text
 
-            n2hensuu3 = CInt(n2.Value)
+            l34 = CInt(n2.Value)
 
-            synaiyou33 = c3.Text
+            l35 = c3.Text
 
-            n3hensuu3 = CInt(n3.Value)
+            l36 = CInt(n3.Value)
 
-            d2hensuu3 = d2.Value
+            l37 = d2.Value
 
         ElseIf lode = 4 Then
 
@@ -2132,19 +2132,19 @@ Partial Public Class Form1
             End If
 
             ' Same fields as slot 1, held in this slot's own variables.
-            synaiyou41 = c1.Text
+            l41 = c1.Text
 
-            n1hensuu4 = CInt(n1.Value)
+            l42 = CInt(n1.Value)
 
-            synaiyou42 = c2.Text
+            l43 = c2.Text
 
-            n2hensuu4 = CInt(n2.Value)
+            l44 = CInt(n2.Value)
 
-            synaiyou43 = c3.Text
+            l45 = c3.Text
 
-            n3hensuu4 = CInt(n3.Value)
+            l46 = CInt(n3.Value)
 
-            d2hensuu4 = d2.Value
+            l47 = d2.Value
 
         ElseIf lode = 5 Then
             ' Cleared first for the same reason as slot 1.
@@ -2416,19 +2416,19 @@ Partial Public Class Form1
             End If
 
             ' Same fields as slot 1, held in this slot's own variables.
-            synaiyou51 = c1.Text
+            l51 = c1.Text
 
-            n1hensuu5 = CInt(n1.Value)
+            l52 = CInt(n1.Value)
 
-            synaiyou52 = c2.Text
+            l53 = c2.Text
 
-            n2hensuu5 = CInt(n2.Value)
+            l54 = CInt(n2.Value)
 
-            synaiyou53 = c3.Text
+            l55 = c3.Text
 
-            n3hensuu5 = CInt(n3.Value)
+            l56 = CInt(n3.Value)
 
-            d2hensuu5 = d2.Value
+            l57 = d2.Value
 
         End If
 
@@ -2447,67 +2447,67 @@ Partial Public Class Form1
         Next
 
         ' Slot 1's combo texts and chapter counts alternate, text first, in the order c1, c2, c3.
-        WriteLine(1, synaiyou1)
-        WriteLine(1, n1hensuu1)
-        WriteLine(1, synaiyou2)
-        WriteLine(1, n2hensuu1)
-        WriteLine(1, synaiyou3)
-        WriteLine(1, n3hensuu1)
+        WriteLine(1, l11)
+        WriteLine(1, l12)
+        WriteLine(1, l13)
+        WriteLine(1, l14)
+        WriteLine(1, l15)
+        WriteLine(1, l16)
         ' WriteLine puts a Date between # signs and a String in double quotes, the delimited form
         ' that Input reads back.
-        WriteLine(1, d2hensuu1)
+        WriteLine(1, l17)
 
         ' Slot 2 follows, in the same 73-record shape as slot 1.
         For count = 0 To 65
             WriteLine(1, syo2(count))
         Next
 
-        WriteLine(1, synaiyou21)
-        WriteLine(1, n1hensuu2)
-        WriteLine(1, synaiyou22)
-        WriteLine(1, n2hensuu2)
-        WriteLine(1, synaiyou23)
-        WriteLine(1, n3hensuu2)
-        WriteLine(1, d2hensuu2)
+        WriteLine(1, l21)
+        WriteLine(1, l22)
+        WriteLine(1, l23)
+        WriteLine(1, l24)
+        WriteLine(1, l25)
+        WriteLine(1, l26)
+        WriteLine(1, l27)
 
         ' Slot 3, same shape.
         For count = 0 To 65
             WriteLine(1, syo3(count))
         Next
 
-        WriteLine(1, synaiyou31)
-        WriteLine(1, n1hensuu3)
-        WriteLine(1, synaiyou32)
-        WriteLine(1, n2hensuu3)
-        WriteLine(1, synaiyou33)
-        WriteLine(1, n3hensuu3)
-        WriteLine(1, d2hensuu3)
+        WriteLine(1, l31)
+        WriteLine(1, l32)
+        WriteLine(1, l33)
+        WriteLine(1, l34)
+        WriteLine(1, l35)
+        WriteLine(1, l36)
+        WriteLine(1, l37)
 
         ' Slot 4, same shape.
         For count = 0 To 65
             WriteLine(1, syo4(count))
         Next
 
-        WriteLine(1, synaiyou41)
-        WriteLine(1, n1hensuu4)
-        WriteLine(1, synaiyou42)
-        WriteLine(1, n2hensuu4)
-        WriteLine(1, synaiyou43)
-        WriteLine(1, n3hensuu4)
-        WriteLine(1, d2hensuu4)
+        WriteLine(1, l41)
+        WriteLine(1, l42)
+        WriteLine(1, l43)
+        WriteLine(1, l44)
+        WriteLine(1, l45)
+        WriteLine(1, l46)
+        WriteLine(1, l47)
 
         ' Slot 5, same shape; its date is the last record in the file.
         For count = 0 To 65
             WriteLine(1, syo5(count))
         Next
 
-        WriteLine(1, synaiyou51)
-        WriteLine(1, n1hensuu5)
-        WriteLine(1, synaiyou52)
-        WriteLine(1, n2hensuu5)
-        WriteLine(1, synaiyou53)
-        WriteLine(1, n3hensuu5)
-        WriteLine(1, d2hensuu5)
+        WriteLine(1, l51)
+        WriteLine(1, l52)
+        WriteLine(1, l53)
+        WriteLine(1, l54)
+        WriteLine(1, l55)
+        WriteLine(1, l56)
+        WriteLine(1, l57)
 
 
         ' Closing flushes the records; until then the file on disk may be incomplete.
