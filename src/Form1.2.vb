@@ -40,7 +40,7 @@ Partial Public Class Form1
             n1.Maximum = 36
         ElseIf c1.Text = "エズラ記" Then
             n1.Maximum = 10
-        ElseIf c1.Text = "ネヘミヤ" Then
+        ElseIf c1.Text = "ネヘミヤ記" Then
             n1.Maximum = 13
         ElseIf c1.Text = "エステル記" Then
             n1.Maximum = 10

@@ -40,7 +40,7 @@ Partial Public Class Form1
             n2.Maximum = 36
         ElseIf c2.Text = "エズラ記" Then
             n2.Maximum = 10
-        ElseIf c2.Text = "ネヘミヤ" Then
+        ElseIf c2.Text = "ネヘミヤ記" Then
             n2.Maximum = 13
         ElseIf c2.Text = "エステル記" Then
             n2.Maximum = 10

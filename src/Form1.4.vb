@@ -42,7 +42,7 @@ Partial Public Class Form1
             Me.n3.Maximum = 36
         ElseIf Me.c3.Text = "エズラ記" Then
             Me.n3.Maximum = 10
-        ElseIf Me.c3.Text = "ネヘミヤ" Then
+        ElseIf Me.c3.Text = "ネヘミヤ記" Then
             Me.n3.Maximum = 13
         ElseIf Me.c3.Text = "エステル記" Then
             Me.n3.Maximum = 10
