@@ -117,123 +117,127 @@ Partial Public Class Form1
         FileClose(1)
         ' Both opens locate data.ini through CurDir, the process working directory at load time.
         FileOpen(1, CurDir() & "\data.ini", OpenMode.Input)
-        ' A newly created file is empty, so nothing is read here. The defaults set above stay,
-        ' lode stays 0 and no record is put on the form.
-        If Not EOF(1) Then
+        Try
+            ' A newly created file is empty, so nothing is read here. The defaults set above stay,
+            ' lode stays 0 and no record is put on the form.
+            If Not EOF(1) Then
 
-            ' The file is read strictly in sequence: lode first, then five records of 66 ticks
-            ' followed by seven values. That is 1 + 5 × 73 = 366 fields in all, so adding or
-            ' moving a field shifts every field after it.
-            Input(1, lode)
+                ' The file is read strictly in sequence: lode first, then five records of 66 ticks
+                ' followed by seven values. That is 1 + 5 × 73 = 366 fields in all, so adding or
+                ' moving a field shifts every field after it.
+                Input(1, lode)
 
-            ' These are record 1's ticks. Index i is one book's check box in the order lode1
-            ' assigns them, 0 for souseiki through 65 for keiji.
-            For i = 0 To 65
-                Input(1, syo1(i))
+                ' These are record 1's ticks. Index i is one book's check box in the order lode1
+                ' assigns them, 0 for souseiki through 65 for keiji.
+                For i = 0 To 65
+                    Input(1, syo1(i))
 
-            Next i
-            ' After the ticks come the record's seven values in the order text, number, text,
-            ' number, text, number, date. lode1 shows them in c1, n1, c2, n2, c3, n3 and d2.
-            Input(1, l11)
-            Input(1, l12)
-            Input(1, l13)
-            Input(1, l14)
-            Input(1, l15)
-            Input(1, l16)
-            Input(1, l17)
+                Next i
+                ' After the ticks come the record's seven values in the order text, number, text,
+                ' number, text, number, date. lode1 shows them in c1, n1, c2, n2, c3, n3 and d2.
+                Input(1, l11)
+                Input(1, l12)
+                Input(1, l13)
+                Input(1, l14)
+                Input(1, l15)
+                Input(1, l16)
+                Input(1, l17)
 
-            For i = 0 To 65
-                Input(1, syo2(i))
-            Next i
-            Input(1, l21)
-            Input(1, l22)
-            Input(1, l23)
-            Input(1, l24)
-            Input(1, l25)
-            Input(1, l26)
-            Input(1, l27)
-            For i = 0 To 65
-                Input(1, syo3(i))
-            Next i
+                For i = 0 To 65
+                    Input(1, syo2(i))
+                Next i
+                Input(1, l21)
+                Input(1, l22)
+                Input(1, l23)
+                Input(1, l24)
+                Input(1, l25)
+                Input(1, l26)
+                Input(1, l27)
+                For i = 0 To 65
+                    Input(1, syo3(i))
+                Next i
 
-            Input(1, l31)
-            Input(1, l32)
-            Input(1, l33)
-            Input(1, l34)
-            Input(1, l35)
-            Input(1, l36)
-            Input(1, l37)
+                Input(1, l31)
+                Input(1, l32)
+                Input(1, l33)
+                Input(1, l34)
+                Input(1, l35)
+                Input(1, l36)
+                Input(1, l37)
 
-            For i = 0 To 65
-                Input(1, syo4(i))
-            Next i
+                For i = 0 To 65
+                    Input(1, syo4(i))
+                Next i
 
-            Input(1, l41)
-            Input(1, l42)
-            Input(1, l43)
-            Input(1, l44)
-            Input(1, l45)
-            Input(1, l46)
-            Input(1, l47)
+                Input(1, l41)
+                Input(1, l42)
+                Input(1, l43)
+                Input(1, l44)
+                Input(1, l45)
+                Input(1, l46)
+                Input(1, l47)
 
-            For i = 0 To 65
-                Input(1, syo5(i))
-            Next i
+                For i = 0 To 65
+                    Input(1, syo5(i))
+                Next i
 
-            Input(1, l51)
-            Input(1, l52)
-            Input(1, l53)
-            Input(1, l54)
-            Input(1, l55)
-            Input(1, l56)
-            Input(1, l57)
-            ' lode selects the record shown at start. Any value other than 1 to 5 shows no record
-            ' and keeps the form's designer state.
-            If lode = 1 Then
-                Call lode1()
-            ElseIf lode = 2 Then
-                Call lode2()
+                Input(1, l51)
+                Input(1, l52)
+                Input(1, l53)
+                Input(1, l54)
+                Input(1, l55)
+                Input(1, l56)
+                Input(1, l57)
+                ' lode selects the record shown at start. Any value other than 1 to 5 shows no record
+                ' and keeps the form's designer state.
+                If lode = 1 Then
+                    Call lode1()
+                ElseIf lode = 2 Then
+                    Call lode2()
 
-                ' Menu ticks are set after loading so that exactly one data item matches the
-                ' record on screen, as the menu handlers do.
-                data1.Checked = False
-                data2.Checked = True
-                data3.Checked = False
-                data4.Checked = False
-                data5.Checked = False
+                    ' Menu ticks are set after loading so that exactly one data item matches the
+                    ' record on screen, as the menu handlers do.
+                    data1.Checked = False
+                    data2.Checked = True
+                    data3.Checked = False
+                    data4.Checked = False
+                    data5.Checked = False
 
-            ElseIf lode = 3 Then
-                Call lode3()
+                ElseIf lode = 3 Then
+                    Call lode3()
 
-                data1.Checked = False
-                data2.Checked = False
-                data3.Checked = True
-                data4.Checked = False
-                data5.Checked = False
+                    data1.Checked = False
+                    data2.Checked = False
+                    data3.Checked = True
+                    data4.Checked = False
+                    data5.Checked = False
 
 
-            ElseIf lode = 4 Then
+                ElseIf lode = 4 Then
 
-                Call lode4()
+                    Call lode4()
 
-                data1.Checked = False
-                data2.Checked = False
-                data3.Checked = False
-                data4.Checked = True
-                data5.Checked = False
-            ElseIf lode = 5 Then
+                    data1.Checked = False
+                    data2.Checked = False
+                    data3.Checked = False
+                    data4.Checked = True
+                    data5.Checked = False
+                ElseIf lode = 5 Then
 
-                Call lode5()
+                    Call lode5()
 
-                data1.Checked = False
-                data2.Checked = False
-                data3.Checked = False
-                data4.Checked = False
-                data5.Checked = True
+                    data1.Checked = False
+                    data2.Checked = False
+                    data3.Checked = False
+                    data4.Checked = False
+                    data5.Checked = True
+                End If
             End If
-        End If
-        ' This runs whether or not the file held data, so the file is closed on both paths.
-        FileClose(1)
+        Finally
+            ' This runs whether or not the file held data or a read failed, so the file is closed
+            ' on every path.
+            FileClose(1)
+        End Try
 
     End Sub
 
