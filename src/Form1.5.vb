@@ -963,9 +963,9 @@ Partial Public Class Form1
         ' Same calculation for pages. Nothing read over 365 days gives 1912 / 365 = 5.238…, which
         ' shows as 5.2 pages a day.
         nitijanpage = CDec(Math.Round(CDbl(1912 - page) / nissuu, 1))
-        ' page / 20.12 is rounded to a whole number, so page 1006 shows 50. Math.Round on a Double
-        ' rounds a value ending in .5 to the even neighbour.
-        traberu1.Text = Math.Round(page / 20.12)
+        ' page / 19.12 is rounded to a whole number, so page 956 shows 50 and all 1912 pages show
+        ' 100. Math.Round on a Double rounds a value ending in .5 to the even neighbour.
+        traberu1.Text = Math.Round(page / 19.12)
         traberu1.Text += "%"
         ' & binds more loosely than -, so h - hyou and 1912 - page are worked out before being
         ' joined to the text.

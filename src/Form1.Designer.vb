@@ -1134,7 +1134,7 @@ Partial Class Form1
         '
         'tpro
         '
-        Me.tpro.Maximum = 2012
+        Me.tpro.Maximum = 1912
         Me.tpro.Name = "tpro"
         Me.tpro.Size = New System.Drawing.Size(100, 17)
         Me.tpro.Step = 1

@@ -145,6 +145,14 @@ Public Class Form1Tests
         Assert.AreEqual("""民数記""", lines(67))
         Assert.AreEqual("10", lines(68))
         StringAssert.StartsWith("#2026-12-18", lines(73))
+
+        ' Every book read fills the bar and shows 100%.
+        For Each b As CheckBox In f.GroupBox1.Controls.OfType(Of CheckBox)()
+            b.Checked = True
+        Next
+        f.Button2.PerformClick()
+        Assert.AreEqual("100%", f.traberu1.Text)
+        Assert.AreEqual(f.tpro.Maximum, f.tpro.Value)
     End Sub
 
     <Test()> _
