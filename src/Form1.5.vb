@@ -34,9 +34,9 @@ Partial Public Class Form1
             page += 90
         Else
             ' Because of ElseIf, only the first of c1, c2, c3 that names this book adds pages. A
-            ' second combo with the same name is ignored here, although its spinner count is still
-            ' added to hyou further down. A combo text that does not match a book name character
-            ' for character adds no pages at all.
+            ' second combo with the same name is ignored here, and its spinner count is left out of
+            ' hyou further down. A combo text that does not match a book name character for
+            ' character adds no pages at all.
             If c1.Text = "創世記" Then
                 ' CInt rounds after every book, so page is always a whole number and each partly
                 ' read book adds a rounded share. For example, 3 chapters gives 1.8 × 3 = 5.4,
@@ -944,21 +944,30 @@ Partial Public Class Form1
             End If
         End If
 
-        ' The three spinner counts are added whether or not the combo's text matched any book
-        ' above. NumericUpDown.Value is a Decimal, so each sum is converted back to Integer on
-        ' assignment.
-        hyou += n1.Value
-        hyou += n2.Value
-        hyou += n3.Value
+        ' As with pages above, a spinner's count is added only when its combo's book is not ticked
+        ' and no earlier combo names it. NumericUpDown.Value is a Decimal, so each sum is converted
+        ' back to Integer on assignment.
+        Dim ticked As New List(Of String)
+        For Each b As System.Windows.Forms.CheckBox In GroupBox1.Controls.OfType(Of System.Windows.Forms.CheckBox)()
+            If b.Checked Then ticked.Add(b.Text)
+        Next
+        If Not ticked.Contains(c1.Text) Then hyou += n1.Value
+        If Not ticked.Contains(c2.Text) And c2.Text <> c1.Text Then hyou += n2.Value
+        If Not ticked.Contains(c3.Text) And c3.Text <> c1.Text And c3.Text <> c2.Text Then hyou += n3.Value
 
-        ' Both end dates count. The same date in d1 and d2 gives 0 + 1 = 1 day, and the first to
-        ' the last day of a 365-day year gives 364 + 1 = 365.
-        nissuu = DateDiff(DateInterval.Day, d1.Value, d2.Value)
+        ' Both end dates count, whatever the time of day each picker holds. The same date in d1
+        ' and d2 gives 0 + 1 = 1 day, and the first to the last day of a 365-day year gives
+        ' 364 + 1 = 365.
+        nissuu = DateDiff(DateInterval.Day, d1.Value.Date, d2.Value.Date)
         nissuu += 1
+        ' A d2 before d1 leaves no day to read in, so nothing is worked out or saved.
+        If nissuu < 1 Then
+            Rkekka.Text = "目標の日を現在の日付以降にしてください"
+            Rpage.Text = ""
+            Exit Sub
+        End If
         ' Rounded to one decimal. With nothing read and 365 days, 1189 / 365 = 3.257… shows as 3.3
-        ' chapters a day. If d2 is exactly one day before d1, nissuu is 0, the division gives
-        ' infinity or NaN, and CDec throws OverflowException. A d2 further back gives a negative
-        ' nissuu and negative daily amounts.
+        ' chapters a day.
         nitijansyou = CDec(Math.Round(CDbl(h - hyou) / CDbl(nissuu), 1))
         ' Same calculation for pages. Nothing read over 365 days gives 1912 / 365 = 5.238…, which
         ' shows as 5.2 pages a day.

@@ -176,6 +176,17 @@ Public Class Form1Tests
         f.n2.Value = 20
         f.Button2.PerformClick()
         Assert.AreEqual("約1894ページ", f.Lpage.Text)
+
+        ' Days count by date, whatever the time of day each picker holds.
+        f.d1.Value = New Date(2026, 12, 15, 20, 0, 0)
+        f.d2.Value = New Date(2026, 12, 18, 9, 0, 0)
+        f.Button2.PerformClick()
+        Assert.AreEqual("4日", f.Lniti.Text)
+
+        ' A target the day before the current date leaves no day, and says so.
+        f.d2.Value = New Date(2026, 12, 14)
+        f.Button2.PerformClick()
+        Assert.AreEqual("目標の日を現在の日付以降にしてください", f.Rkekka.Text)
     End Sub
 
     <Test()> _
