@@ -41,11 +41,11 @@ Partial Public Class Form1
                 ' CInt rounds after every book, so page is always a whole number and each partly
                 ' read book adds a rounded share. For example, 3 chapters gives 1.8 × 3 = 5.4,
                 ' which adds 5 pages to a whole running total.
-                page = CInt(page + 1.8 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.8 * n1.Value)
             ElseIf c2.Text = "創世記" Then
-                page = CInt(page + 1.8 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.8 * n2.Value)
             ElseIf c3.Text = "創世記" Then
-                page = CInt(page + 1.8 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.8 * n3.Value)
             End If
         End If
 
@@ -55,11 +55,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "出エジプト記" Then
                 ' 71 pages / 40 chapters = 1.775.
-                page = CInt(page + 1.775 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.775 * n1.Value)
             ElseIf c2.Text = "出エジプト記" Then
-                page = CInt(page + 1.775 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.775 * n2.Value)
             ElseIf c3.Text = "出エジプト記" Then
-                page = CInt(page + 1.775 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.775 * n3.Value)
             End If
         End If
 
@@ -70,11 +70,11 @@ Partial Public Class Form1
             If c1.Text = "レビ記" Then
                 ' The long literals are the page count divided by the chapter count written out in
                 ' full, here 53 / 27.
-                page = CInt(page + 1.962962962962963 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.962962962962963 * n1.Value)
             ElseIf c2.Text = "レビ記" Then
-                page = CInt(page + 1.962962962962963 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.962962962962963 * n2.Value)
             ElseIf c3.Text = "レビ記" Then
-                page = CInt(page + 1.962962962962963 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.962962962962963 * n3.Value)
             End If
         End If
 
@@ -84,11 +84,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "民数記" Then
                 ' 71 / 36 = 1.9722…
-                page = CInt(page + 1.9722222222222223 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.9722222222222223 * n1.Value)
             ElseIf c2.Text = "民数記" Then
-                page = CInt(page + 1.9722222222222223 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.9722222222222223 * n2.Value)
             ElseIf c3.Text = "民数記" Then
-                page = CInt(page + 1.9722222222222223 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.9722222222222223 * n3.Value)
             End If
         End If
 
@@ -98,11 +98,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "申命記" Then
                 ' 64 / 34 = 1.8823…
-                page = CInt(page + 1.8823529411764706 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.8823529411764706 * n1.Value)
             ElseIf c2.Text = "申命記" Then
-                page = CInt(page + 1.8823529411764706 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.8823529411764706 * n2.Value)
             ElseIf c3.Text = "申命記" Then
-                page = CInt(page + 1.8823529411764706 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.8823529411764706 * n3.Value)
             End If
         End If
 
@@ -112,11 +112,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ヨシュア記" Then
                 ' 41 / 24 = 1.7083…
-                page = CInt(page + 1.7083333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.7083333333333333 * n1.Value)
             ElseIf c2.Text = "ヨシュア記" Then
-                page = CInt(page + 1.7083333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.7083333333333333 * n2.Value)
             ElseIf c3.Text = "ヨシュア記" Then
-                page = CInt(page + 1.7083333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.7083333333333333 * n3.Value)
             End If
         End If
 
@@ -126,11 +126,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "裁き人の書" Then
                 ' 45 / 21 = 2.1428…, so 10 chapters add 21 pages after rounding 21.43.
-                page = CInt(page + 2.142857142857143 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.142857142857143 * n1.Value)
             ElseIf c2.Text = "裁き人の書" Then
-                page = CInt(page + 2.142857142857143 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.142857142857143 * n2.Value)
             ElseIf c3.Text = "裁き人の書" Then
-                page = CInt(page + 2.142857142857143 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.142857142857143 * n3.Value)
             End If
         End If
 
@@ -142,11 +142,11 @@ Partial Public Class Form1
                 ' CInt rounds a value ending in .5 to the nearest even whole number, so the
                 ' running total decides the result. For example, 10 + 1.5 = 11.5 becomes 12, and
                 ' 11 + 1.5 = 12.5 also becomes 12.
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "ルツ記" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "ルツ記" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -156,11 +156,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "サムエル記第一" Then
                 ' 59 / 31 = 1.9032…
-                page = CInt(page + 1.903225806451613 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.903225806451613 * n1.Value)
             ElseIf c2.Text = "サムエル記第一" Then
-                page = CInt(page + 1.903225806451613 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.903225806451613 * n2.Value)
             ElseIf c3.Text = "サムエル記第一" Then
-                page = CInt(page + 1.903225806451613 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.903225806451613 * n3.Value)
             End If
         End If
 
@@ -170,11 +170,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "サムエル記第二" Then
                 ' 50 / 24 = 2.0833…
-                page = CInt(page + 2.0833333333333335 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.0833333333333335 * n1.Value)
             ElseIf c2.Text = "サムエル記第二" Then
-                page = CInt(page + 2.0833333333333335 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.0833333333333335 * n2.Value)
             ElseIf c3.Text = "サムエル記第二" Then
-                page = CInt(page + 2.0833333333333335 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.0833333333333335 * n3.Value)
             End If
         End If
 
@@ -184,11 +184,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "列王記第一" Then
                 ' 54 / 22 = 2.4545…, the largest factor in the old-testament part.
-                page = CInt(page + 2.4545454545454546 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.4545454545454546 * n1.Value)
             ElseIf c2.Text = "列王記第一" Then
-                page = CInt(page + 2.4545454545454546 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.4545454545454546 * n2.Value)
             ElseIf c3.Text = "列王記第一" Then
-                page = CInt(page + 2.4545454545454546 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.4545454545454546 * n3.Value)
             End If
         End If
 
@@ -198,11 +198,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "列王記第二" Then
                 ' 51 / 25 = 2.04 exactly.
-                page = CInt(page + 2.04 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.04 * n1.Value)
             ElseIf c2.Text = "列王記第二" Then
-                page = CInt(page + 2.04 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.04 * n2.Value)
             ElseIf c3.Text = "列王記第二" Then
-                page = CInt(page + 2.04 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.04 * n3.Value)
             End If
         End If
 
@@ -212,11 +212,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "歴代誌第一" Then
                 ' 48 / 29 = 1.6551…
-                page = CInt(page + 1.6551724137931034 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.6551724137931034 * n1.Value)
             ElseIf c2.Text = "歴代誌第一" Then
-                page = CInt(page + 1.6551724137931034 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.6551724137931034 * n2.Value)
             ElseIf c3.Text = "歴代誌第一" Then
-                page = CInt(page + 1.6551724137931034 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.6551724137931034 * n3.Value)
             End If
         End If
 
@@ -226,11 +226,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "歴代誌第二" Then
                 ' 57 / 36 = 1.5833…
-                page = CInt(page + 1.5833333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5833333333333333 * n1.Value)
             ElseIf c2.Text = "歴代誌第二" Then
-                page = CInt(page + 1.5833333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5833333333333333 * n2.Value)
             ElseIf c3.Text = "歴代誌第二" Then
-                page = CInt(page + 1.5833333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5833333333333333 * n3.Value)
             End If
         End If
 
@@ -240,11 +240,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "エズラ記" Then
                 ' 16 / 10 = 1.6.
-                page = CInt(page + 1.6 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.6 * n1.Value)
             ElseIf c2.Text = "エズラ記" Then
-                page = CInt(page + 1.6 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.6 * n2.Value)
             ElseIf c3.Text = "エズラ記" Then
-                page = CInt(page + 1.6 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.6 * n3.Value)
             End If
         End If
 
@@ -254,11 +254,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ネヘミヤ記" Then
                 ' 24 / 13 = 1.8461…
-                page = CInt(page + 1.8461538461538463 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.8461538461538463 * n1.Value)
             ElseIf c2.Text = "ネヘミヤ記" Then
-                page = CInt(page + 1.8461538461538463 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.8461538461538463 * n2.Value)
             ElseIf c3.Text = "ネヘミヤ記" Then
-                page = CInt(page + 1.8461538461538463 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.8461538461538463 * n3.Value)
             End If
         End If
 
@@ -268,11 +268,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "エステル記" Then
                 ' 12 / 10 = 1.2.
-                page = CInt(page + 1.2 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.2 * n1.Value)
             ElseIf c2.Text = "エステル記" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.2 * n2.Value)
             ElseIf c3.Text = "エステル記" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.2 * n3.Value)
 
             End If
         End If
@@ -283,11 +283,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ヨブ記" Then
                 ' 58 / 42 = 1.3809…
-                page = CInt(page + 1.380952380952381 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.380952380952381 * n1.Value)
             ElseIf c2.Text = "ヨブ記" Then
-                page = CInt(page + 1.380952380952381 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.380952380952381 * n2.Value)
             ElseIf c3.Text = "ヨブ記" Then
-                page = CInt(page + 1.380952380952381 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.380952380952381 * n3.Value)
             End If
         End If
 
@@ -297,11 +297,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "詩編" Then
                 ' 158 / 150 = 1.0533…, so 100 chapters add 105 pages after rounding 105.33.
-                page = CInt(page + 1.0533333333333332 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.0533333333333332 * n1.Value)
             ElseIf c2.Text = "詩編" Then
-                page = CInt(page + 1.0533333333333332 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.0533333333333332 * n2.Value)
             ElseIf c3.Text = "詩編" Then
-                page = CInt(page + 1.0533333333333332 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.0533333333333332 * n3.Value)
             End If
         End If
 
@@ -311,11 +311,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "箴言" Then
                 ' 39 / 31 = 1.2580…
-                page = CInt(page + 1.2580645161290323 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.2580645161290323 * n1.Value)
             ElseIf c2.Text = "箴言" Then
-                page = CInt(page + 1.2580645161290323 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.2580645161290323 * n2.Value)
             ElseIf c3.Text = "箴言" Then
-                page = CInt(page + 1.2580645161290323 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.2580645161290323 * n3.Value)
             End If
         End If
 
@@ -325,11 +325,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "伝道の書" Then
                 ' 13 / 12 = 1.0833…
-                page = CInt(page + 1.0833333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.0833333333333333 * n1.Value)
             ElseIf c2.Text = "伝道の書" Then
-                page = CInt(page + 1.0833333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.0833333333333333 * n2.Value)
             ElseIf c3.Text = "伝道の書" Then
-                page = CInt(page + 1.0833333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.0833333333333333 * n3.Value)
             End If
         End If
 
@@ -340,11 +340,11 @@ Partial Public Class Form1
             If c1.Text = "ソロモンの歌" Then
                 ' 7 / 8 = 0.875. This book has fewer pages than chapters, so a chapter counts as
                 ' less than a page.
-                page = CInt(page + 0.875 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 0.875 * n1.Value)
             ElseIf c2.Text = "ソロモンの歌" Then
-                page = CInt(page + 0.875 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 0.875 * n2.Value)
             ElseIf c3.Text = "ソロモンの歌" Then
-                page = CInt(page + 0.875 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 0.875 * n3.Value)
             End If
         End If
 
@@ -354,11 +354,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "イザヤ書" Then
                 ' 89 / 66 = 1.3484…
-                page = CInt(page + 1.3484848484848484 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3484848484848484 * n1.Value)
             ElseIf c2.Text = "イザヤ書" Then
-                page = CInt(page + 1.3484848484848484 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3484848484848484 * n2.Value)
             ElseIf c3.Text = "イザヤ書" Then
-                page = CInt(page + 1.3484848484848484 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3484848484848484 * n3.Value)
             End If
         End If
 
@@ -368,11 +368,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "エレミヤ書" Then
                 ' 100 / 52 = 1.9230…
-                page = CInt(page + 1.9230769230769231 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.9230769230769231 * n1.Value)
             ElseIf c2.Text = "エレミヤ書" Then
-                page = CInt(page + 1.9230769230769231 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.9230769230769231 * n2.Value)
             ElseIf c3.Text = "エレミヤ書" Then
-                page = CInt(page + 1.9230769230769231 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.9230769230769231 * n3.Value)
             End If
         End If
 
@@ -382,11 +382,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "哀歌" Then
                 ' 12 / 5 = 2.4.
-                page = CInt(page + 2.4 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.4 * n1.Value)
             ElseIf c2.Text = "哀歌" Then
-                page = CInt(page + 2.4 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.4 * n2.Value)
             ElseIf c3.Text = "哀歌" Then
-                page = CInt(page + 2.4 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.4 * n3.Value)
             End If
         End If
 
@@ -396,11 +396,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "エゼキエル書" Then
                 ' 88 / 48 = 1.8333…
-                page = CInt(page + 1.8333333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.8333333333333333 * n1.Value)
             ElseIf c2.Text = "エゼキエル書" Then
-                page = CInt(page + 1.8333333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.8333333333333333 * n2.Value)
             ElseIf c3.Text = "エゼキエル書" Then
-                page = CInt(page + 1.8333333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.8333333333333333 * n3.Value)
             End If
         End If
 
@@ -410,11 +410,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ダニエル書" Then
                 ' 21 / 12 = 1.75.
-                page = CInt(page + 1.75 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.75 * n1.Value)
             ElseIf c2.Text = "ダニエル書" Then
-                page = CInt(page + 1.75 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.75 * n2.Value)
             ElseIf c3.Text = "ダニエル書" Then
-                page = CInt(page + 1.75 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.75 * n3.Value)
             End If
         End If
 
@@ -424,11 +424,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ホセア書" Then
                 ' 13 / 14 = 0.9285…, another book with fewer pages than chapters.
-                page = CInt(page + 0.9285714285714286 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 0.9285714285714286 * n1.Value)
             ElseIf c2.Text = "ホセア書" Then
-                page = CInt(page + 0.9285714285714286 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 0.9285714285714286 * n2.Value)
             ElseIf c3.Text = "ホセア書" Then
-                page = CInt(page + 0.9285714285714286 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 0.9285714285714286 * n3.Value)
             End If
         End If
 
@@ -438,11 +438,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ヨエル書" Then
                 ' 5 / 3 = 1.6666…
-                page = CInt(page + 1.6666666666666667 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.6666666666666667 * n1.Value)
             ElseIf c2.Text = "ヨエル書" Then
-                page = CInt(page + 1.6666666666666667 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.6666666666666667 * n2.Value)
             ElseIf c3.Text = "ヨエル書" Then
-                page = CInt(page + 1.6666666666666667 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.6666666666666667 * n3.Value)
             End If
         End If
 
@@ -452,11 +452,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "アモス書" Then
                 ' 10 / 9 = 1.1111…
-                page = CInt(page + 1.1111111111111112 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.1111111111111112 * n1.Value)
             ElseIf c2.Text = "アモス書" Then
-                page = CInt(page + 1.1111111111111112 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.1111111111111112 * n2.Value)
             ElseIf c3.Text = "アモス書" Then
-                page = CInt(page + 1.1111111111111112 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.1111111111111112 * n3.Value)
             End If
         End If
 
@@ -466,11 +466,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "オバデヤ書" Then
                 ' The factor is 1 because this book's page and chapter counts are equal, 1 / 1.
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "オバデヤ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "オバデヤ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -479,11 +479,11 @@ Partial Public Class Form1
             page += 4
         Else
             If c1.Text = "ヨナ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "ヨナ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "ヨナ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -492,11 +492,11 @@ Partial Public Class Form1
             page += 7
         Else
             If c1.Text = "ミカ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "ミカ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "ミカ書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -505,11 +505,11 @@ Partial Public Class Form1
             page += 3
         Else
             If c1.Text = "ナホム書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "ナホム書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "ナホム書" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -519,11 +519,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ハバクク書" Then
                 ' 4 / 3 = 1.3333…
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3333333333333333 * n1.Value)
             ElseIf c2.Text = "ハバクク書" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3333333333333333 * n2.Value)
             ElseIf c3.Text = "ハバクク書" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3333333333333333 * n3.Value)
             End If
         End If
 
@@ -532,11 +532,11 @@ Partial Public Class Form1
             page += 4
         Else
             If c1.Text = "ゼパニヤ書" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3333333333333333 * n1.Value)
             ElseIf c2.Text = "ゼパニヤ書" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3333333333333333 * n2.Value)
             ElseIf c3.Text = "ゼパニヤ書" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3333333333333333 * n3.Value)
             End If
         End If
 
@@ -546,11 +546,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ハガイ書" Then
                 ' 3 / 2 = 1.5.
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "ハガイ書" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "ハガイ書" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -560,11 +560,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ゼカリヤ書" Then
                 ' 12 / 14 = 0.8571…
-                page = CInt(page + 0.8571428571428571 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 0.8571428571428571 * n1.Value)
             ElseIf c2.Text = "ゼカリヤ書" Then
-                page = CInt(page + 0.8571428571428571 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 0.8571428571428571 * n2.Value)
             ElseIf c3.Text = "ゼカリヤ書" Then
-                page = CInt(page + 0.8571428571428571 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 0.8571428571428571 * n3.Value)
             End If
         End If
 
@@ -574,11 +574,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "マラキ書" Then
                 ' 5 / 4 = 1.25.
-                page = CInt(page + 1.25 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.25 * n1.Value)
             ElseIf c2.Text = "マラキ書" Then
-                page = CInt(page + 1.25 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.25 * n2.Value)
             ElseIf c3.Text = "マラキ書" Then
-                page = CInt(page + 1.25 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.25 * n3.Value)
             End If
         End If
 
@@ -588,11 +588,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "マタイ" Then
                 ' 55 / 28 = 1.9642…
-                page = CInt(page + 1.9642857142857142 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.9642857142857142 * n1.Value)
             ElseIf c2.Text = "マタイ" Then
-                page = CInt(page + 1.9642857142857142 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.9642857142857142 * n2.Value)
             ElseIf c3.Text = "マタイ" Then
-                page = CInt(page + 1.9642857142857142 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.9642857142857142 * n3.Value)
             End If
         End If
 
@@ -602,11 +602,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "マルコ" Then
                 ' 35 / 16 = 2.1875.
-                page = CInt(page + 2.1875 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.1875 * n1.Value)
             ElseIf c2.Text = "マルコ" Then
-                page = CInt(page + 2.1875 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.1875 * n2.Value)
             ElseIf c3.Text = "マルコ" Then
-                page = CInt(page + 2.1875 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.1875 * n3.Value)
             End If
         End If
 
@@ -616,11 +616,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ルカ" Then
                 ' 61 / 24 = 2.5416…, the largest factor of all 66 books.
-                page = CInt(page + 2.5416666666666665 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.5416666666666665 * n1.Value)
             ElseIf c2.Text = "ルカ" Then
-                page = CInt(page + 2.5416666666666665 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.5416666666666665 * n2.Value)
             ElseIf c3.Text = "ルカ" Then
-                page = CInt(page + 2.5416666666666665 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.5416666666666665 * n3.Value)
             End If
         End If
 
@@ -630,11 +630,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ヨハネ" Then
                 ' 48 / 21 = 2.2857…
-                page = CInt(page + 2.2857142857142856 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2.2857142857142856 * n1.Value)
             ElseIf c2.Text = "ヨハネ" Then
-                page = CInt(page + 2.2857142857142856 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2.2857142857142856 * n2.Value)
             ElseIf c3.Text = "ヨハネ" Then
-                page = CInt(page + 2.2857142857142856 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2.2857142857142856 * n3.Value)
             End If
         End If
 
@@ -644,11 +644,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "使徒" Then
                 ' 56 / 28 = 2.
-                page = CInt(page + 2 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2 * n1.Value)
             ElseIf c2.Text = "使徒" Then
-                page = CInt(page + 2 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2 * n2.Value)
             ElseIf c3.Text = "使徒" Then
-                page = CInt(page + 2 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2 * n3.Value)
             End If
         End If
 
@@ -658,11 +658,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ローマ" Then
                 ' 24 / 16 = 1.5.
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "ローマ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "ローマ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -672,11 +672,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "コリント第一" Then
                 ' 25 / 16 = 1.5625.
-                page = CInt(page + 1.5625 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5625 * n1.Value)
             ElseIf c2.Text = "コリント第一" Then
-                page = CInt(page + 1.5625 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5625 * n2.Value)
             ElseIf c3.Text = "コリント第一" Then
-                page = CInt(page + 1.5625 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5625 * n3.Value)
             End If
         End If
 
@@ -686,11 +686,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "コリント第二" Then
                 ' 17 / 13 = 1.3076…
-                page = CInt(page + 1.3076923076923077 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3076923076923077 * n1.Value)
             ElseIf c2.Text = "コリント第二" Then
-                page = CInt(page + 1.3076923076923077 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3076923076923077 * n2.Value)
             ElseIf c3.Text = "コリント第二" Then
-                page = CInt(page + 1.3076923076923077 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3076923076923077 * n3.Value)
             End If
         End If
 
@@ -699,11 +699,11 @@ Partial Public Class Form1
             page += 9
         Else
             If c1.Text = "ガラテア" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "ガラテア" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "ガラテア" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -712,11 +712,11 @@ Partial Public Class Form1
             page += 8
         Else
             If c1.Text = "エフェソス" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3333333333333333 * n1.Value)
             ElseIf c2.Text = "エフェソス" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3333333333333333 * n2.Value)
             ElseIf c3.Text = "エフェソス" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3333333333333333 * n3.Value)
             End If
         End If
 
@@ -725,11 +725,11 @@ Partial Public Class Form1
             page += 6
         Else
             If c1.Text = "フィリピ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "フィリピ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "フィリピ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -738,11 +738,11 @@ Partial Public Class Form1
             page += 6
         Else
             If c1.Text = "コロサイ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.5 * n1.Value)
             ElseIf c2.Text = "コロサイ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.5 * n2.Value)
             ElseIf c3.Text = "コロサイ" Then
-                page = CInt(page + 1.5 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.5 * n3.Value)
             End If
         End If
 
@@ -751,11 +751,11 @@ Partial Public Class Form1
             page += 5
         Else
             If c1.Text = "テサロニケ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "テサロニケ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "テサロニケ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -764,11 +764,11 @@ Partial Public Class Form1
             page += 3
         Else
             If c1.Text = "テサロニケ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "テサロニケ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "テサロニケ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -777,11 +777,11 @@ Partial Public Class Form1
             page += 6
         Else
             If c1.Text = "テモテ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "テモテ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "テモテ第一" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -790,11 +790,11 @@ Partial Public Class Form1
             page += 5
         Else
             If c1.Text = "テモテ第二" Then
-                page = CInt(page + 1.25 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.25 * n1.Value)
             ElseIf c2.Text = "テモテ第二" Then
-                page = CInt(page + 1.25 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.25 * n2.Value)
             ElseIf c3.Text = "テモテ第二" Then
-                page = CInt(page + 1.25 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.25 * n3.Value)
             End If
         End If
 
@@ -803,11 +803,11 @@ Partial Public Class Form1
             page += 3
         Else
             If c1.Text = "テトス" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "テトス" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "テトス" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -816,11 +816,11 @@ Partial Public Class Form1
             page += 1
         Else
             If c1.Text = "フィレモン" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "フィレモン" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "フィレモン" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -830,11 +830,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ヘブライ" Then
                 ' 18 / 13 = 1.3846…
-                page = CInt(page + 1.3846153846153846 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3846153846153846 * n1.Value)
             ElseIf c2.Text = "ヘブライ" Then
-                page = CInt(page + 1.3846153846153846 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3846153846153846 * n2.Value)
             ElseIf c3.Text = "ヘブライ" Then
-                page = CInt(page + 1.3846153846153846 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3846153846153846 * n3.Value)
             End If
         End If
 
@@ -843,11 +843,11 @@ Partial Public Class Form1
             page += 6
         Else
             If c1.Text = "ヤコブ" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.2 * n1.Value)
             ElseIf c2.Text = "ヤコブ" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.2 * n2.Value)
             ElseIf c3.Text = "ヤコブ" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.2 * n3.Value)
             End If
         End If
 
@@ -856,11 +856,11 @@ Partial Public Class Form1
             page += 7
         Else
             If c1.Text = "ペテロ第一" Then
-                page = CInt(page + 1.4 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.4 * n1.Value)
             ElseIf c2.Text = "ペテロ第一" Then
-                page = CInt(page + 1.4 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.4 * n2.Value)
             ElseIf c3.Text = "ペテロ第一" Then
-                page = CInt(page + 1.4 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.4 * n3.Value)
             End If
         End If
 
@@ -869,11 +869,11 @@ Partial Public Class Form1
             page += 4
         Else
             If c1.Text = "ペテロ第二" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.3333333333333333 * n1.Value)
             ElseIf c2.Text = "ペテロ第二" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.3333333333333333 * n2.Value)
             ElseIf c3.Text = "ペテロ第二" Then
-                page = CInt(page + 1.3333333333333333 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.3333333333333333 * n3.Value)
             End If
         End If
 
@@ -882,11 +882,11 @@ Partial Public Class Form1
             page += 6
         Else
             If c1.Text = "ヨハネ第一" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.2 * n1.Value)
             ElseIf c2.Text = "ヨハネ第一" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.2 * n2.Value)
             ElseIf c3.Text = "ヨハネ第一" Then
-                page = CInt(page + 1.2 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.2 * n3.Value)
             End If
         End If
 
@@ -895,11 +895,11 @@ Partial Public Class Form1
             page += 1
         Else
             If c1.Text = "ヨハネ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "ヨハネ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "ヨハネ第二" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -908,11 +908,11 @@ Partial Public Class Form1
             page += 1
         Else
             If c1.Text = "ヨハネ第三" Then
-                page = CInt(page + 1 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1 * n1.Value)
             ElseIf c2.Text = "ヨハネ第三" Then
-                page = CInt(page + 1 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1 * n2.Value)
             ElseIf c3.Text = "ヨハネ第三" Then
-                page = CInt(page + 1 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1 * n3.Value)
             End If
         End If
 
@@ -922,11 +922,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "ユダ" Then
                 ' One chapter over two pages gives a factor of 2.
-                page = CInt(page + 2 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 2 * n1.Value)
             ElseIf c2.Text = "ユダ" Then
-                page = CInt(page + 2 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 2 * n2.Value)
             ElseIf c3.Text = "ユダ" Then
-                page = CInt(page + 2 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 2 * n3.Value)
             End If
         End If
 
@@ -936,11 +936,11 @@ Partial Public Class Form1
         Else
             If c1.Text = "啓示" Then
                 ' 26 / 22 = 1.1818…
-                page = CInt(page + 1.1818181818181819 * Convert.ToDouble(n1.Value))
+                page = CInt(page + 1.1818181818181819 * n1.Value)
             ElseIf c2.Text = "啓示" Then
-                page = CInt(page + 1.1818181818181819 * Convert.ToDouble(n2.Value))
+                page = CInt(page + 1.1818181818181819 * n2.Value)
             ElseIf c3.Text = "啓示" Then
-                page = CInt(page + 1.1818181818181819 * Convert.ToDouble(n3.Value))
+                page = CInt(page + 1.1818181818181819 * n3.Value)
             End If
         End If
 
