@@ -11,7 +11,7 @@ Partial Public Class Form1
         ' 1189 is the sum of the 66 chapter counts added to hyou below. 1912, used further down,
         ' is the sum of the 66 page counts added to page. Changing any book's count means changing
         ' the matching total.
-        Dim h As Integer = 1189
+        Dim zennsyou As Integer = 1189
 
         Dim hyou As Integer
         Dim nissuu As Integer
@@ -968,18 +968,18 @@ Partial Public Class Form1
         End If
         ' Rounded to one decimal. With nothing read and 365 days, 1189 / 365 = 3.257… shows as 3.3
         ' chapters a day.
-        nitijansyou = CDec(Math.Round(CDbl(h - hyou) / CDbl(nissuu), 1))
+        nitijansyou = CDec(Math.Round((zennsyou - hyou) / nissuu, 1))
         ' Same calculation for pages. Nothing read over 365 days gives 1912 / 365 = 5.238…, which
         ' shows as 5.2 pages a day.
-        nitijanpage = CDec(Math.Round(CDbl(1912 - page) / nissuu, 1))
+        nitijanpage = CDec(Math.Round((1912 - page) / nissuu, 1))
         ' page / 19.12 is rounded to a whole number, so page 956 shows 50 and all 1912 pages show
         ' 100. Math.Round on a Double rounds a value ending in .5 to the even neighbour.
         traberu1.Text = Math.Round(page / 19.12)
         traberu1.Text += "%"
-        ' & binds more loosely than -, so h - hyou and 1912 - page are worked out before being
-        ' joined to the text.
+        ' & binds more loosely than -, so zennsyou - hyou and 1912 - page are worked out before
+        ' being joined to the text.
         Lniti.Text = nissuu & "日"
-        Lsyou.Text = h - hyou & "章"
+        Lsyou.Text = zennsyou - hyou & "章"
         Lpage.Text = "約" & 1912 - page & "ページ"
         Rkekka.Text = "一日" & nitijansyou & "章読むと目標の日までに通読することができます"
         Rpage.Text = "一日約" & nitijanpage & "ページ読むと目標の日までに通読することができます"
